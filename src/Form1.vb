@@ -35,6 +35,7 @@ Partial Public Class Form1
         ' The target is reloaded from settings on every save, so a target saved on the details tab
         ' is used without restarting.
         TextBox52.Text = My.Settings.TargetWeightAmalgimated
+        WriteBoxes(Me.WeighInTableBindingSource)
 
         ' TextBox49 is built as whole & "." & fraction, so it reads "." when both parts are empty.
         ' In that case all calculations are skipped and only the save below runs.
@@ -162,6 +163,7 @@ Partial Public Class Form1
     Private Sub ToolStripButton1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton1.Click
         Mdl_Add_Calories()
         Me.Validate()
+        WriteBoxes(Me.FoodTableBindingSource)
         Me.FoodTableBindingSource.EndEdit()
         Me.FoodTableTableAdapter.Update(Me.FoodDataSet.FoodTable)
 
@@ -251,6 +253,47 @@ Partial Public Class Form1
         TextBox57.Text = ""
         TextBox50.Text = ""
         TextBox51.Text = ""
+    End Sub
+
+    ''' <summary>
+    ''' Empty boxes are written to their records as DBNull, as .NET's bindings write them. Mono's
+    ''' refuse empty text for a number or a date and keep the focus in the box.
+    ''' </summary>
+    Private Sub Bindings_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        For Each source In {FoodTableBindingSource, WeighInTableBindingSource}
+            For Each box As Binding In source.CurrencyManager.Bindings
+                AddHandler box.Parse, AddressOf EmptyBox_Parse
+            Next
+        Next
+    End Sub
+
+    Private Sub EmptyBox_Parse(ByVal sender As Object, ByVal e As ConvertEventArgs)
+        If CStr(e.Value) = "" Then e.Value = DBNull.Value
+    End Sub
+
+    ''' <summary>
+    ''' Writes the boxes of the source into its current record, as .NET's Validate and EndEdit do
+    ''' before a record is saved or left. Mono's write only a box that loses the focus, so a date
+    ''' picked from the calendar or a recounted total would be lost. Text that is no number stays
+    ''' out of the record.
+    ''' </summary>
+    Private Sub WriteBoxes(ByVal source As BindingSource)
+        For Each box As Binding In source.CurrencyManager.Bindings
+            Try
+                box.WriteValue()
+            Catch ex As ArgumentException
+            End Try
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' Makes a record added by either navigator's Add button the current one, so that the boxes show
+    ''' it. Mono's BindingSource.AddNew leaves the position where it was.
+    ''' </summary>
+    Private Sub BindingSource_ListChanged(ByVal sender As Object, ByVal e As System.ComponentModel.ListChangedEventArgs) Handles FoodTableBindingSource.ListChanged, WeighInTableBindingSource.ListChanged
+        If e.ListChangedType = System.ComponentModel.ListChangedType.ItemAdded Then
+            CType(sender, BindingSource).Position = e.NewIndex
+        End If
     End Sub
 
     Private Sub BindingNavigatorAddNewItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BindingNavigatorAddNewItem.Click

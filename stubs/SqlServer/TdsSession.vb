@@ -13,6 +13,7 @@ Public Class TdsSession
     Private ReadOnly dataFolder As String
     Private ReadOnly schemaFolder As String
     Private connection As SqliteConnection
+    Private ReadOnly declaredTypes As New Dictionary(Of String, String)
 
     Public Sub New(client As TcpClient, dataFolder As String, schemaFolder As String)
         Me.client = client
@@ -141,12 +142,21 @@ Public Class TdsSession
         Dim schema = Path.Combine(schemaFolder, database & ".sql")
         Using count = connection.CreateCommand()
             count.CommandText = "SELECT count(*) FROM sqlite_master"
-            If CLng(count.ExecuteScalar()) > 0 OrElse Not File.Exists(schema) Then Return
+            If CLng(count.ExecuteScalar()) = 0 AndAlso File.Exists(schema) Then
+                ' An IDENTITY key becomes SQLite's INTEGER PRIMARY KEY, which numbers new rows itself.
+                count.CommandText = Regex.Replace(File.ReadAllText(schema), "\bint\s+IDENTITY\s*\(\s*1\s*,\s*1\s*\)", "INTEGER", RegexOptions.IgnoreCase)
+                count.ExecuteNonQuery()
+            End If
         End Using
-        Using create = connection.CreateCommand()
-            ' An IDENTITY key becomes SQLite's INTEGER PRIMARY KEY, which numbers new rows itself.
-            create.CommandText = Regex.Replace(File.ReadAllText(schema), "\bint\s+IDENTITY\s*\(\s*1\s*,\s*1\s*\)", "INTEGER", RegexOptions.IgnoreCase)
-            create.ExecuteNonQuery()
+
+        ' The columns' declared types, with the scale of their decimals, which results follow.
+        Using columns = connection.CreateCommand()
+            columns.CommandText = "SELECT c.name, c.type FROM sqlite_master t, pragma_table_info(t.name) c WHERE t.type = 'table'"
+            Using reader = columns.ExecuteReader()
+                While reader.Read()
+                    declaredTypes(reader.GetString(0)) = reader.GetString(1)
+                End While
+            End Using
         End Using
     End Sub
 
@@ -317,12 +327,12 @@ Public Class TdsSession
     ''' <summary>
     ''' Writes the column metadata and every row; the TDS type follows the column's declared type.
     ''' </summary>
-    Private Shared Function WriteRows(w As BinaryWriter, reader As SqliteDataReader) As Integer
+    Private Function WriteRows(w As BinaryWriter, reader As SqliteDataReader) As Integer
         Dim kinds(reader.FieldCount - 1) As Kind, scales(reader.FieldCount - 1) As Byte
         w.Write(CByte(&H81))
         w.Write(CUShort(reader.FieldCount))
         For i = 0 To reader.FieldCount - 1
-            Dim declared = reader.GetDataTypeName(i).ToUpperInvariant()
+            Dim declared = If(declaredTypes.GetValueOrDefault(reader.GetName(i)), reader.GetDataTypeName(i)).ToUpperInvariant()
             Dim scale = Regex.Match(declared, "\(\s*\d+\s*,\s*(\d+)\s*\)")
             kinds(i) = If(declared.Contains("INT"), Kind.Int, If(declared.Contains("DATE"), Kind.DateTime,
                 If(declared.StartsWith("DEC") OrElse declared.StartsWith("NUMERIC"), Kind.Decimal,
