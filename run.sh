@@ -9,7 +9,7 @@ root=$PWD
 mode=${1:-start}
 
 packages="mono-runtime libmono-system-windows-forms4.0-cil libmono-system-data4.0-cil
-  libmono-system-configuration4.0-cil libmono-system-xml-linq4.0-cil xvfb xauth"
+  libmono-system-configuration4.0-cil libmono-system-xml-linq4.0-cil xvfb"
 missing=$(for p in $packages; do dpkg -s "$p" >/dev/null 2>&1 || echo "$p"; done)
 if [ -n "$missing" ]; then
   apt-get update -qq
@@ -37,15 +37,23 @@ fi
 port=$(grep -oP 'Data Source=127\.0\.0\.1,\K[0-9]+' src/app.config | head -n 1)
 dotnet stubs/SqlServer/bin/Release/net10.0/SqlServer.dll "$port" "$data" "$root/src/Database" &
 server=$!
-trap 'kill $server 2>/dev/null' EXIT
+xvfb=
+trap 'kill $server $xvfb 2>/dev/null' EXIT
 for _ in $(seq 50); do (exec 3<>"/dev/tcp/127.0.0.1/$port") 2>/dev/null && break; sleep 0.2; done
 
+if [ -z "${DISPLAY:-}" ]; then
+  n=99
+  while [ -e "/tmp/.X$n-lock" ]; do n=$((n + 1)); done
+  Xvfb ":$n" -screen 0 1024x768x24 -nolisten tcp >/dev/null 2>&1 &
+  xvfb=$!
+  export DISPLAY=":$n"
+  for _ in $(seq 50); do [ -e "/tmp/.X11-unix/X$n" ] && break; sleep 0.2; done
+fi
+
 export PATH=$browser:$PATH MONO_IOMAP=all
-display=()
-[ -n "${DISPLAY:-}" ] || display=(xvfb-run -a -s "-screen 0 1024x768x24")
 if [ "$mode" = test ]; then
   cd "$work"
-  "${display[@]}" mono "$root/tests/bin/Release/net48/MyDietDiary.Tests.exe"
+  mono "$root/tests/bin/Release/net48/MyDietDiary.Tests.exe"
 else
-  "${display[@]}" mono "$root/src/bin/Release/net48/My Diet Diary.exe"
+  mono "$root/src/bin/Release/net48/My Diet Diary.exe"
 fi

@@ -37,6 +37,23 @@ Public Class FoodDiaryTests
         AreEqual(False, SavedDays().Any(Function(d) d.RecNo = day.RecNo), "deleted day stored")
     End Sub
 
+    ''' <summary>
+    ''' An empty calorie box lets the focus move on, and the day is saved with no value there.
+    ''' </summary>
+    Public Sub EmptyBoxLetsTheFocusMoveOn()
+        Dim form = MainForm()
+        form.TabControl1.SelectedTab = form.TabPage2
+        form.BindingNavigatorAddNewItem1.PerformClick()
+        TypeInto(form.TextBox17, "")
+        TypeInto(form.TextBox3, "Apple")
+        AreEqual("TextBox3", form.ActiveControl.Name, "box with the focus")
+        form.ToolStripButton1.PerformClick()
+
+        Dim day = SavedDays().Last()
+        AreEqual("Apple", day.Food2, "food saved")
+        AreEqual(True, day.IsCal2Null(), "empty calorie box saved as no value")
+    End Sub
+
     Private Shared Function SavedDays() As List(Of FoodDataSet.FoodTableRow)
         Dim food As New FoodDataSet
         Call New FoodDataSetTableAdapters.FoodTableTableAdapter().Fill(food.FoodTable)
