@@ -356,6 +356,24 @@ Partial Public Class Form1
     End Sub
 
     ''' <summary>
+    ''' Mono's DateTimePicker never raises CloseUp. Its calendar hands the focus back to the picker
+    ''' when it closes, so the first focus after a drop-down is taken as the close.
+    ''' </summary>
+    Private droppedDownPicker As DateTimePicker
+
+    Private Sub DateTimePicker_DropDown(ByVal sender As Object, ByVal e As System.EventArgs) Handles DateTimePicker1.DropDown, DateTimePicker2.DropDown, DateTimePicker3.DropDown
+        droppedDownPicker = CType(sender, DateTimePicker)
+    End Sub
+
+    Private Sub DateTimePicker_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles DateTimePicker1.GotFocus, DateTimePicker2.GotFocus, DateTimePicker3.GotFocus
+        If sender IsNot droppedDownPicker Then Exit Sub
+        droppedDownPicker = Nothing
+        If sender Is DateTimePicker1 Then DateTimePicker1_CloseUp(sender, e)
+        If sender Is DateTimePicker2 Then DateTimePicker2_CloseUp(sender, e)
+        If sender Is DateTimePicker3 Then DateTimePicker3_CloseUp(sender, e)
+    End Sub
+
+    ''' <summary>
     ''' Refreshed on each entry to the tab, so rows saved since the form loaded appear in the
     ''' report.
     ''' </summary>

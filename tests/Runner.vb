@@ -77,12 +77,16 @@ Module Diary
     End Sub
 
     ''' <summary>
-    ''' Sets a date picker and closes its calendar, as a user picking a date does.
+    ''' Picks a date as a user does: the picker's button drops its calendar down, the date is
+    ''' chosen, and the button closes the calendar again (Mono's DateTimePicker.DropDownButtonClicked).
     ''' </summary>
     Sub PickDate(picker As DateTimePicker, value As Date)
+        Dim button = GetType(DateTimePicker).GetMethod("DropDownButtonClicked", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+        button.Invoke(picker, Nothing)
+        Application.DoEvents()
         picker.Value = value
-        GetType(DateTimePicker).GetMethod("OnCloseUp", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).
-            Invoke(picker, {EventArgs.Empty})
+        button.Invoke(picker, Nothing)
+        Application.DoEvents()
     End Sub
 
     ''' <summary>
