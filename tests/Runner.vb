@@ -33,7 +33,7 @@ Module Runner
 End Module
 
 ''' <summary>
-''' What the tests share: the program's main form, its settings, the browser log and checks.
+''' What the tests share: the program's main form, typing, picking dates, the browser log and checks.
 ''' </summary>
 Module Diary
 
@@ -45,10 +45,6 @@ Module Diary
         Dim form = My_Diet_Diary.My.MyProject.Forms.Form1
         If Not form.Visible Then form.Show()
         Return form
-    End Function
-
-    Function Settings() As My_Diet_Diary.My.MySettings
-        Return My_Diet_Diary.My.MySettings.Default
     End Function
 
     ''' <summary>
