@@ -6,7 +6,7 @@ Module MdlAddCalories
     ''' <summary>
     ''' Public and shared by all callers. It holds only the last computed total.
     ''' </summary>
-    Public total As Int16
+    Public total As Long
 
 
     Public Sub Mdl_Add_Calories()
@@ -16,177 +16,201 @@ Module MdlAddCalories
         total = 0
 
         Try
-            Dim TextBox16Value As Int16
-            ' An empty or non-numeric box throws FormatException and so adds nothing. Each entry
-            ' and the running total must fit Int16 (-32768 to 32767). OverflowException is not
-            ' caught, so a larger value stops the recount.
-            TextBox16Value = Convert.ToInt16(Form1.TextBox16.Text)
+            Dim TextBox16Value As Integer
+            ' An empty or non-numeric box throws FormatException and so adds nothing; so does a
+            ' number beyond Integer, which throws OverflowException. The Long total holds the sum
+            ' of every box.
+            TextBox16Value = Convert.ToInt32(Form1.TextBox16.Text)
 
             total = total + TextBox16Value
 
         Catch ex As FormatException
+        Catch ex As OverflowException
         End Try
 
         Try
-            Dim TextBox17Value As Int16
-            TextBox17Value = Convert.ToInt16(Form1.TextBox17.Text)
+            Dim TextBox17Value As Integer
+            TextBox17Value = Convert.ToInt32(Form1.TextBox17.Text)
 
             total = total + TextBox17Value
         Catch ex As FormatException
+        Catch ex As OverflowException
         End Try
 
         Try
-            Dim TextBox18Value As Int16
-            TextBox18Value = Convert.ToInt16(Form1.TextBox18.Text)
+            Dim TextBox18Value As Integer
+            TextBox18Value = Convert.ToInt32(Form1.TextBox18.Text)
             total = total + TextBox18Value
         Catch ex As FormatException
+        Catch ex As OverflowException
         End Try
 
         Try
-            Dim TextBox19Value As Int16
-            TextBox19Value = Convert.ToInt16(Form1.TextBox19.Text)
+            Dim TextBox19Value As Integer
+            TextBox19Value = Convert.ToInt32(Form1.TextBox19.Text)
             total = total + TextBox19Value
         Catch ex As FormatException
+        Catch ex As OverflowException
         End Try
 
         Try
-            Dim TextBox20Value As Int16
-            TextBox20Value = Convert.ToInt16(Form1.TextBox20.Text)
+            Dim TextBox20Value As Integer
+            TextBox20Value = Convert.ToInt32(Form1.TextBox20.Text)
             total = total + TextBox20Value
         Catch ex As FormatException
+        Catch ex As OverflowException
         End Try
 
         Try
-            Dim TextBox21Value As Int16
-            TextBox21Value = Convert.ToInt16(Form1.TextBox21.Text)
+            Dim TextBox21Value As Integer
+            TextBox21Value = Convert.ToInt32(Form1.TextBox21.Text)
             total = total + TextBox21Value
         Catch ex As FormatException
+        Catch ex As OverflowException
         End Try
 
         Try
-            Dim TextBox22Value As Int16
-            TextBox22Value = Convert.ToInt16(Form1.TextBox22.Text)
+            Dim TextBox22Value As Integer
+            TextBox22Value = Convert.ToInt32(Form1.TextBox22.Text)
             total = total + TextBox22Value
         Catch ex As FormatException
+        Catch ex As OverflowException
         End Try
 
         Try
-            Dim TextBox23Value As Int16
-            TextBox23Value = Convert.ToInt16(Form1.TextBox23.Text)
+            Dim TextBox23Value As Integer
+            TextBox23Value = Convert.ToInt32(Form1.TextBox23.Text)
             total = total + TextBox23Value
         Catch ex As FormatException
+        Catch ex As OverflowException
         End Try
 
         Try
-            Dim TextBox24Value As Int16
-            TextBox24Value = Convert.ToInt16(Form1.TextBox24.Text)
+            Dim TextBox24Value As Integer
+            TextBox24Value = Convert.ToInt32(Form1.TextBox24.Text)
             total = total + TextBox24Value
         Catch ex As FormatException
+        Catch ex As OverflowException
         End Try
 
         Try
-            Dim TextBox25Value As Int16
-            TextBox25Value = Convert.ToInt16(Form1.TextBox25.Text)
+            Dim TextBox25Value As Integer
+            TextBox25Value = Convert.ToInt32(Form1.TextBox25.Text)
             total = total + TextBox25Value
         Catch ex As FormatException
+        Catch ex As OverflowException
         End Try
 
         Try
-            Dim TextBox26Value As Int16
-            TextBox26Value = Convert.ToInt16(Form1.TextBox26.Text)
+            Dim TextBox26Value As Integer
+            TextBox26Value = Convert.ToInt32(Form1.TextBox26.Text)
             total = total + TextBox26Value
         Catch ex As FormatException
+        Catch ex As OverflowException
         End Try
 
         Try
-            Dim TextBox29Value As Int16
-            TextBox29Value = Convert.ToInt16(Form1.TextBox29.Text)
+            Dim TextBox29Value As Integer
+            TextBox29Value = Convert.ToInt32(Form1.TextBox29.Text)
             total = total + TextBox29Value
         Catch ex As FormatException
+        Catch ex As OverflowException
         End Try
 
         Try
-            Dim TextBox28Value As Int16
-            TextBox28Value = Convert.ToInt16(Form1.TextBox28.Text)
+            Dim TextBox28Value As Integer
+            TextBox28Value = Convert.ToInt32(Form1.TextBox28.Text)
             total = total + TextBox28Value
         Catch ex As FormatException
+        Catch ex As OverflowException
         End Try
 
         Try
-            Dim TextBox27Value As Int16
-            TextBox27Value = Convert.ToInt16(Form1.TextBox27.Text)
+            Dim TextBox27Value As Integer
+            TextBox27Value = Convert.ToInt32(Form1.TextBox27.Text)
             total = total + TextBox27Value
         Catch ex As FormatException
+        Catch ex As OverflowException
         End Try
 
         Try
-            Dim TextBox41Value As Int16
-            TextBox41Value = Convert.ToInt16(Form1.TextBox41.Text)
+            Dim TextBox41Value As Integer
+            TextBox41Value = Convert.ToInt32(Form1.TextBox41.Text)
             total = total + TextBox41Value
         Catch ex As FormatException
+        Catch ex As OverflowException
         End Try
 
         Try
-            Dim TextBox39Value As Int16
-            TextBox39Value = Convert.ToInt16(Form1.TextBox39.Text)
+            Dim TextBox39Value As Integer
+            TextBox39Value = Convert.ToInt32(Form1.TextBox39.Text)
             total = total + TextBox39Value
         Catch ex As FormatException
+        Catch ex As OverflowException
         End Try
 
         Try
-            Dim TextBox34Value As Int16
-            TextBox34Value = Convert.ToInt16(Form1.TextBox34.Text)
+            Dim TextBox34Value As Integer
+            TextBox34Value = Convert.ToInt32(Form1.TextBox34.Text)
             total = total + TextBox34Value
         Catch ex As FormatException
+        Catch ex As OverflowException
         End Try
 
         Try
-            Dim TextBox36Value As Int16
-            TextBox36Value = Convert.ToInt16(Form1.TextBox36.Text)
+            Dim TextBox36Value As Integer
+            TextBox36Value = Convert.ToInt32(Form1.TextBox36.Text)
             total = total + TextBox36Value
         Catch ex As FormatException
+        Catch ex As OverflowException
         End Try
 
         Try
-            Dim TextBox61Value As Int16
-            TextBox61Value = Convert.ToInt16(Form1.TextBox61.Text)
+            Dim TextBox61Value As Integer
+            TextBox61Value = Convert.ToInt32(Form1.TextBox61.Text)
             total = total + TextBox61Value
         Catch ex As FormatException
+        Catch ex As OverflowException
         End Try
 
         Try
-            Dim textbox59Value As Int16
-            textbox59Value = Convert.ToInt16(Form1.TextBox59.Text)
+            Dim textbox59Value As Integer
+            textbox59Value = Convert.ToInt32(Form1.TextBox59.Text)
             total = total + textbox59Value
         Catch ex As FormatException
+        Catch ex As OverflowException
         End Try
 
         Try
-            Dim TextBox69Value As Int16
-            TextBox69Value = Convert.ToInt16(Form1.TextBox69.Text)
+            Dim TextBox69Value As Integer
+            TextBox69Value = Convert.ToInt32(Form1.TextBox69.Text)
             total = total + TextBox69Value
         Catch ex As FormatException
+        Catch ex As OverflowException
         End Try
 
         Try
-            Dim TextBox67Value As Int16
-            TextBox67Value = Convert.ToInt16(Form1.TextBox67.Text)
+            Dim TextBox67Value As Integer
+            TextBox67Value = Convert.ToInt32(Form1.TextBox67.Text)
             total = total + TextBox67Value
         Catch ex As FormatException
+        Catch ex As OverflowException
         End Try
 
         Try
-            Dim TextBox65Value As Int16
-            TextBox65Value = Convert.ToInt16(Form1.TextBox65.Text)
+            Dim TextBox65Value As Integer
+            TextBox65Value = Convert.ToInt32(Form1.TextBox65.Text)
             total = total + TextBox65Value
         Catch ex As FormatException
+        Catch ex As OverflowException
         End Try
 
         Try
-            Dim TextBox63Value As Int16
-            TextBox63Value = Convert.ToInt16(Form1.TextBox63.Text)
+            Dim TextBox63Value As Integer
+            TextBox63Value = Convert.ToInt32(Form1.TextBox63.Text)
             total = total + TextBox63Value
         Catch ex As FormatException
+        Catch ex As OverflowException
         End Try
 
         ' Form1 here is the Visual Basic default instance, so only that instance of the form is
@@ -194,12 +218,13 @@ Module MdlAddCalories
         Form1.TextBox30.Text = CStr(total)
 
         Try
-            Dim AllowanceValue As Int16
-            ' If the saved allowance is not numeric, TextBox32 keeps its previous value. For
-            ' example, an allowance of 2000 with a total of 1850 shows 150.
-            AllowanceValue = Convert.ToInt16(My.Settings.DailyCalorieAllowance)
+            Dim AllowanceValue As Integer
+            ' If the saved allowance is not numeric or beyond Integer, TextBox32 keeps its previous
+            ' value. For example, an allowance of 2000 with a total of 1850 shows 150.
+            AllowanceValue = Convert.ToInt32(My.Settings.DailyCalorieAllowance)
             Form1.TextBox32.Text = CStr(AllowanceValue - total)
         Catch ex As FormatException
+        Catch ex As OverflowException
         End Try
 
 

@@ -25,6 +25,13 @@ Public Class CaloriesTests
         AreEqual("400", form.TextBox32.Text, "calories left")
         AreEqual("Calories Left from your personal allowance:", form.Label5.Text, "label within the allowance")
         AreEqual(Color.Black, form.Label5.ForeColor, "label colour within the allowance")
+
+        ' A box past Short, and a day past it in sum, still recount; a number past Integer adds nothing.
+        TypeInto(form.TextBox17, "40000")
+        AreEqual("41600", form.TextBox30.Text, "calories consumed past Short")
+        AreEqual("-39600", form.TextBox32.Text, "calories left past Short")
+        TypeInto(form.TextBox18, "99999999999")
+        AreEqual("41600", form.TextBox30.Text, "calories consumed with a number past Integer")
         form.FoodTableBindingSource.CancelEdit()
     End Sub
 
