@@ -3,29 +3,6 @@ Imports System.IO
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
-    Friend WithEvents TextBox1 As System.Windows.Forms.TextBox
-    Friend WithEvents Label5 As System.Windows.Forms.Label
-    Friend WithEvents TextBox32 As System.Windows.Forms.TextBox
-    Friend WithEvents TextBox31 As System.Windows.Forms.TextBox
-    Friend WithEvents TextBox37 As System.Windows.Forms.TextBox
-    Friend WithEvents TextBox38 As System.Windows.Forms.TextBox
-    Friend WithEvents WeighInsDataSet As My_Diet_Diary.WeighInsDataSet
-    Friend WithEvents WeighInTableBindingSource As System.Windows.Forms.BindingSource
-    Friend WithEvents WeighInTableTableAdapter As My_Diet_Diary.WeighInsDataSetTableAdapters.WeighInTableTableAdapter
-    Friend WithEvents TextBox48 As System.Windows.Forms.TextBox
-    Friend WithEvents TextBox52 As System.Windows.Forms.TextBox
-    Friend WithEvents TextBox54 As System.Windows.Forms.TextBox
-    Friend WithEvents TextBox53 As System.Windows.Forms.TextBox
-    Friend WithEvents TextBox55 As System.Windows.Forms.TextBox
-    Friend WithEvents TextBox56 As System.Windows.Forms.TextBox
-    Friend WithEvents Label41 As System.Windows.Forms.Label
-    Friend WithEvents TextBox57 As System.Windows.Forms.TextBox
-    Friend WithEvents DateTimePicker1 As System.Windows.Forms.DateTimePicker
-    Friend WithEvents DateTimePicker2 As System.Windows.Forms.DateTimePicker
-    Friend WithEvents ReportViewer2 As Microsoft.Reporting.WinForms.ReportViewer
-    Friend WithEvents DateTimePicker3 As System.Windows.Forms.DateTimePicker
-    Friend WithEvents ToolStripMenuItem4 As System.Windows.Forms.ToolStripMenuItem
-
     ''' <summary>
     ''' Saves the current weigh-in and first fills in the derived figures: the change since the last
     ''' weigh-in, the distance to the target and the coloured change label.
