@@ -18,7 +18,7 @@ Partial Public Class Form1
         ' In that case all calculations are skipped and only the save below runs.
         If TextBox49.Text <> "" AndAlso TextBox49.Text <> "." Then
 
-            'loss/gain since last weight
+            'weight lost so far
             Try
                 Dim TextBox53Value As Decimal
                 ' Only FormatException is caught. Text that does not parse stops the calculations
@@ -29,10 +29,10 @@ Partial Public Class Form1
                 Dim TextBox49Value As Decimal
                 TextBox49Value = Convert.ToDecimal(TextBox49.Text)
 
-                Dim lossGainSinceLastWeightValue As Double
+                Dim weightLostSoFarValue As Double
                 ' A positive result means weight was lost. For example, 80.5 - 79.0 = 1.5.
-                lossGainSinceLastWeightValue = TextBox53Value - TextBox49Value
-                TextBox54.Text = lossGainSinceLastWeightValue
+                weightLostSoFarValue = TextBox53Value - TextBox49Value
+                TextBox54.Text = weightLostSoFarValue
 
                 TextBox55.Text = TextBox49Value
 
@@ -47,7 +47,7 @@ Partial Public Class Form1
                 ' the weight is already below the target.
                 TextBox56.Text = currentWeightValue - TextBox52Value
 
-                'average weight change
+                'change since the last weigh-in
                 Dim currentPosition As Integer
                 ' The position is restored after the read so that EndEdit and Update below act on
                 ' the row being edited, not on the one before it.
@@ -58,27 +58,27 @@ Partial Public Class Form1
                 previousWeight = Convert.ToDecimal(TextBox49.Text)
                 WeighInTableBindingSource.Position = currentPosition
 
-                Dim averageweightChange As Decimal
-                averageweightChange = previousWeight - currentWeightValue
+                Dim weightChangeSinceLastWeighIn As Decimal
+                weightChangeSinceLastWeighIn = previousWeight - currentWeightValue
 
-                TextBox57.Text = averageweightChange
+                TextBox57.Text = weightChangeSinceLastWeighIn
 
                 ' Nothing is left to evaluate if no change was written, so the label keeps its
                 ' previous colour and text.
                 If TextBox57.Text = "" Then Exit Try
-                Dim averageweightChangeValue As Decimal
-                averageweightChangeValue = Convert.ToDecimal(TextBox57.Text)
+                Dim weightChangeSinceLastWeighInValue As Decimal
+                weightChangeSinceLastWeighInValue = Convert.ToDecimal(TextBox57.Text)
 
                 ' A negative change means the weight went up. The label turns red and says "gain".
                 ' Zero counts as a loss.
-                If averageweightChangeValue < 0 Then
+                If weightChangeSinceLastWeighInValue < 0 Then
                     Label41.ForeColor = Color.Red
                 Else
                     Label41.ForeColor = Color.Black
                 End If
 
 
-                If averageweightChangeValue < 0 Then
+                If weightChangeSinceLastWeighInValue < 0 Then
                     Label41.Text = "Weight gain since last weigh in:"
                 Else
                     Label41.Text = "Weight lost since last weigh in:"
