@@ -1,7 +1,7 @@
 Public Class AboutTests
 
     ''' <summary>
-    ''' Job 9: each of the three About items opens the About dialog, and OK closes it.
+    ''' Each of the three About items opens the About dialog, and OK closes it.
     ''' </summary>
     Public Sub AboutItemsOpenTheDialog()
         Dim form = MainForm()

@@ -1,7 +1,7 @@
 Public Class CaloriesTests
 
     ''' <summary>
-    ''' Job 2: every calorie box recounts the day against the saved allowance; below zero the label
+    ''' Every calorie box recounts the day against the saved allowance; below zero the label
     ''' turns red, and text that is no number adds nothing.
     ''' </summary>
     Public Sub CalorieBoxesRecountTheDay()

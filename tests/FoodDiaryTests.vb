@@ -1,7 +1,7 @@
 Public Class FoodDiaryTests
 
     ''' <summary>
-    ''' Job 3: a day added with its date, foods and calories is saved, comes back from the database,
+    ''' A day added with its date, foods and calories is saved, comes back from the database,
     ''' is reached by the navigation buttons and is deleted.
     ''' </summary>
     Public Sub DayIsSavedNavigatedAndDeleted()

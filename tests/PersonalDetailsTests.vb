@@ -1,7 +1,7 @@
 Public Class PersonalDetailsTests
 
     ''' <summary>
-    ''' Job 5: Save Details stores the name, start date, start and target weights and the allowance
+    ''' Save Details stores the name, start date, start and target weights and the allowance
     ''' as user settings and says so; settings loaded afresh have them.
     ''' </summary>
     Public Sub SaveDetailsStoresTheSettings()

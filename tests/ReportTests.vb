@@ -1,7 +1,7 @@
 Public Class ReportTests
 
     ''' <summary>
-    ''' Job 6: entering the weight loss report tab shows every weigh-in under the report's headers,
+    ''' Entering the weight loss report tab shows every weigh-in under the report's headers,
     ''' one saved since the last visit included.
     ''' </summary>
     Public Sub WeightReportShowsTheWeighIns()
@@ -17,7 +17,7 @@ Public Class ReportTests
     End Sub
 
     ''' <summary>
-    ''' Job 7: entering the calorie intake report tab shows each day's date, calories consumed and
+    ''' Entering the calorie intake report tab shows each day's date, calories consumed and
     ''' allowance, a day saved since the last visit included.
     ''' </summary>
     Public Sub CalorieReportShowsTheDays()

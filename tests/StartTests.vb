@@ -1,7 +1,7 @@
 Public Class StartTests
 
     ''' <summary>
-    ''' Job 1: the window opens on the food tab with both tables filled and their newest records
+    ''' The window opens on the food tab with both tables filled and their newest records
     ''' shown; the welcome page opens on the first start only.
     ''' </summary>
     Public Sub StartShowsNewestRecordsAndWelcomesOnce()

@@ -1,7 +1,7 @@
 Public Class WebPageTests
 
     ''' <summary>
-    ''' Job 8: each web page button and Help item opens its own page in the browser.
+    ''' Each web page button and Help item opens its own page in the browser.
     ''' </summary>
     Public Sub ButtonsAndHelpItemsOpenTheirPages()
         Dim form = MainForm()

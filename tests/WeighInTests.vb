@@ -1,7 +1,7 @@
 Public Class WeighInTests
 
     ''' <summary>
-    ''' Job 4: a weigh-in typed as kilograms and grams fills the statistics against the start and
+    ''' A weigh-in typed as kilograms and grams fills the statistics against the start and
     ''' target weights when saved, and is stored with its target weight.
     ''' </summary>
     Public Sub WeighInFillsTheStatisticsAndIsStored()
