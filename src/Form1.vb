@@ -264,6 +264,22 @@ Partial Public Class Form1
     End Sub
 
     ''' <summary>
+    ''' Only the box with the focus can keep the window open, as on .NET. Mono's close validates every
+    ''' box, so a read-only box that the code fills with text its column cannot take kept it open.
+    ''' </summary>
+    Private Sub Form1_FormClosing(ByVal sender As Object, ByVal e As FormClosingEventArgs) Handles Me.FormClosing
+        e.Cancel = False
+        If ActiveControl Is Nothing Then Exit Sub
+        For Each box As Binding In ActiveControl.DataBindings
+            Try
+                box.WriteValue()
+            Catch ex As ArgumentException
+                e.Cancel = True
+            End Try
+        Next
+    End Sub
+
+    ''' <summary>
     ''' Makes a record added by either navigator's Add button the current one, so that the boxes show
     ''' it. Mono's BindingSource.AddNew leaves the position where it was.
     ''' </summary>

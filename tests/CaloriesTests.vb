@@ -33,6 +33,16 @@ Public Class CaloriesTests
         TypeInto(form.TextBox18, "99999999999")
         AreEqual("41600", form.TextBox30.Text, "calories consumed with a number past Integer")
         form.FoodTableBindingSource.CancelEdit()
+
+        ' An allowance that is no number is shown as it is, and that box does not keep the window open.
+        form.TabControl1.SelectedTab = form.TabPage3
+        TypeInto(form.TextBox33, "lots")
+        form.TabControl1.SelectedTab = form.TabPage2
+        TypeInto(form.TextBox16, "100")
+        AreEqual("lots", form.AllowanceTextBox.Text, "allowance that is no number")
+        My_Diet_Diary.My.MySettings.Default.DailyCalorieAllowance = "2000"
+        form.Close()
+        AreEqual(True, form.IsDisposed, "window closed")
     End Sub
 
 End Class
