@@ -12,7 +12,7 @@ Partial Public Class Form1
         ' The target is reloaded from settings on every save, so a target saved on the details tab
         ' is used without restarting.
         TextBox52.Text = My.Settings.TargetWeightAmalgimated
-        WriteBoxes(Me.WeighInTableBindingSource)
+        WriteBoxes(Me.WeighInTableBindingSource.CurrencyManager.Bindings)
 
         ' TextBox49 is built as whole & "." & fraction, so it reads "." when both parts are empty.
         ' In that case all calculations are skipped and only the save below runs.
@@ -140,7 +140,7 @@ Partial Public Class Form1
     Private Sub ToolStripButton1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton1.Click
         Mdl_Add_Calories()
         Me.Validate()
-        WriteBoxes(Me.FoodTableBindingSource)
+        WriteBoxes(Me.FoodTableBindingSource.CurrencyManager.Bindings)
         Me.FoodTableBindingSource.EndEdit()
         Me.FoodTableTableAdapter.Update(Me.FoodDataSet.FoodTable)
 
@@ -249,34 +249,28 @@ Partial Public Class Form1
     End Sub
 
     ''' <summary>
-    ''' Writes the boxes of the source into its current record, as .NET's Validate and EndEdit do
-    ''' before a record is saved or left. Mono's write only a box that loses the focus, so a date
-    ''' picked from the calendar or a recounted total would be lost. Text that is no number stays
-    ''' out of the record.
+    ''' Writes the boxes into the current record, as .NET's Validate and EndEdit do before a record
+    ''' is saved or left. Mono's write only a box that loses the focus, so a date picked from the
+    ''' calendar or a recounted total would be lost. Text that is no number stays out of the record,
+    ''' and False is returned.
     ''' </summary>
-    Private Sub WriteBoxes(ByVal source As BindingSource)
-        For Each box As Binding In source.CurrencyManager.Bindings
+    Private Function WriteBoxes(ByVal boxes As BindingsCollection) As Boolean
+        WriteBoxes = True
+        For Each box As Binding In boxes
             Try
                 box.WriteValue()
             Catch ex As ArgumentException
+                WriteBoxes = False
             End Try
         Next
-    End Sub
+    End Function
 
     ''' <summary>
     ''' Only the box with the focus can keep the window open, as on .NET. Mono's close validates every
     ''' box, so a read-only box that the code fills with text its column cannot take kept it open.
     ''' </summary>
     Private Sub Form1_FormClosing(ByVal sender As Object, ByVal e As FormClosingEventArgs) Handles Me.FormClosing
-        e.Cancel = False
-        If ActiveControl Is Nothing Then Exit Sub
-        For Each box As Binding In ActiveControl.DataBindings
-            Try
-                box.WriteValue()
-            Catch ex As ArgumentException
-                e.Cancel = True
-            End Try
-        Next
+        e.Cancel = ActiveControl IsNot Nothing AndAlso Not WriteBoxes(ActiveControl.DataBindings)
     End Sub
 
     ''' <summary>
